@@ -107,7 +107,7 @@ Public Class Form_NewApp
                     Else
                         ' A missing icon file falls back to default.png; if that file is also
                         ' missing, FromFile throws.
-                        Dim img2 As System.Drawing.Image = System.Drawing.Image.FromFile(Application.StartupPath & "\icons\default.png")
+                        Dim img2 As System.Drawing.Image = System.Drawing.Image.FromFile(Path.Combine(Application.StartupPath, "icons", "default.png"))
                         Home.ImageList1.Images.Add(img2)
                     End If
 

@@ -40,11 +40,11 @@ Partial Module Modulo
                 End If
                 If IO.File.Exists(Application.StartupPath & "\icons\" & NoDirFile) Then
                     Dim img As Image
-                    img = System.Drawing.Image.FromFile(Application.StartupPath & "\icons\" & NoDirFile)
+                    img = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "icons", NoDirFile))
                     Home.ImageList1.Images.Add(img)
                 Else
                     Dim img As Image
-                    img = System.Drawing.Image.FromFile(Application.StartupPath & "\icons\default.png")
+                    img = System.Drawing.Image.FromFile(IO.Path.Combine(Application.StartupPath, "icons", "default.png"))
                     Home.ImageList1.Images.Add(img)
                 End If
             End If
