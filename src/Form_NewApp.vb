@@ -47,7 +47,7 @@ Public Class Form_NewApp
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Cmd_Add_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Cmd_Add.Click
@@ -116,7 +116,7 @@ Public Class Form_NewApp
                     Home.ListView1.Items.Add(lvd2)
                 Next
             End If
-            Me.Dispose()
+            Me.Close()
         Else
             MsgBox("Fill all fields", MsgBoxStyle.Exclamation)
         End If

@@ -27,7 +27,7 @@ Public Class FrmNewCat
         mySwriter.Flush()
         mySwriter.Close()
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -83,7 +83,7 @@ Public Class FrmNewCat
             mySwriter.Close()
         End If
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
@@ -167,6 +167,6 @@ Public Class FrmNewCat
         EXPORT_IN_LISTVIEW()
 
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class
