@@ -155,6 +155,10 @@ Public Class FrmNewCat
         sql = "DELETE FROM DB_Apps WHERE Category = " & tmpPos & ";"
         mycommand = New OleDb.OleDbCommand(sql, myconnection)
         mycommand.ExecuteNonQuery()
+        ' The apps of the later categories move down one position, as their categories did.
+        mycommand = New OleDb.OleDbCommand("UPDATE DB_Apps SET Category = Category - 1 WHERE Category > ?;", myconnection)
+        mycommand.Parameters.AddWithValue("?", tmpPos)
+        mycommand.ExecuteNonQuery()
         myconnection.Close()
 
         '5 - ricarico tabella
@@ -163,6 +167,7 @@ Public Class FrmNewCat
 
         '7 - rimozione elementi da listview
         Home.ListView1.Clear()
+        Home.ListView1.Groups.RemoveAt(tmpPos)
         '8 - ricarico elementi in listview
         EXPORT_IN_LISTVIEW()
 
