@@ -1,0 +1,194 @@
+''' <summary>One test a job of the program, each through the forms as the program joins them.</summary>
+Public Class JobTests
+
+    Private Shared Function Headers(home As Home) As String()
+        Return home.ListView1.Groups.Cast(Of ListViewGroup)().Select(Function(group) group.Header).ToArray()
+    End Function
+
+    Private Shared Function GroupOf(home As Home, name As String) As String
+        Return home.ListView1.Items.Cast(Of ListViewItem)().Single(Function(item) item.Text = name).Group.Header
+    End Function
+
+    Private Shared Function CategoriesFile() As String
+        Return IO.File.ReadAllText(IO.Path.Combine(Folder, "categories.infox"))
+    End Function
+
+    <Fact>
+    Public Sub Start_ShowsEachAppUnderItsCategory()
+        Seed({"Games", "Tools"}, {"Solitaire", "/x/sol", "", 0}, {"Editor", "/x/ed", "", 1})
+        WithHome(Sub(home)
+                     Assert.Equal({"Games", "Tools"}, Headers(home))
+                     Assert.Equal({"Games", "Tools"}, home.List_Cat.Items.Cast(Of String)())
+                     Assert.Equal("Tools", GroupOf(home, "Editor"))
+                     Assert.Equal(FormWindowState.Maximized, home.WindowState)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddApp_StoresItUnderTheChosenCategory()
+        Seed({"Games", "Tools"})
+        Dim image As String = IO.Path.Combine(Folder, "icons", "default.png")
+        WithHome(Sub(home)
+                     Answer(Function(form) TypeOf form Is Form_NewApp,
+                            Sub(form)
+                                Dim dialog = DirectCast(form, Form_NewApp)
+                                dialog.Txt_Name.Text = "Shell"
+                                dialog.Txt_PathFile.Text = "/bin/sh"
+                                dialog.Txt_PathImage.Text = image
+                                dialog.CmbCat.SelectedIndex = 1
+                                dialog.Cmd_Add.PerformClick()
+                            End Sub)
+                     home.CmdNewApp.PerformClick()
+                     Assert.True(home.Enabled)
+                     Assert.Equal({"Shell|/bin/sh|" & image & "|1"}, Rows())
+                     Assert.Equal("Tools", GroupOf(home, "Shell"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditApp_ChangesTheFocusedAppAndRebuildsTheList()
+        Seed({"Games", "Tools"}, {"Solitaire", "/x/sol", "", 0}, {"Editor", "/x/ed", "", 1})
+        Dim filled As String = Nothing
+        WithHome(Sub(home)
+                     home.ListView1.Items(0).Focused = True
+                     Answer(Function(form) TypeOf form Is Form_NewApp,
+                            Sub(form)
+                                Dim dialog = DirectCast(form, Form_NewApp)
+                                filled = dialog.Txt_Name.Text & "|" & dialog.Txt_PathFile.Text & "|" & dialog.CmbCat.Text
+                                dialog.Txt_Name.Text = "Cards"
+                                dialog.Txt_PathImage.Text = "/nowhere/cards.png"
+                                dialog.CmbCat.SelectedIndex = 1
+                                dialog.Cmd_Add.PerformClick()
+                            End Sub)
+                     home.CmdModApp.PerformClick()
+                     Assert.Equal("Solitaire|/x/sol|Games", filled)
+                     Assert.Equal({"Cards|/x/sol|/nowhere/cards.png|1", "Editor|/x/ed||1"}, Rows())
+                     Assert.Equal({"Cards", "Editor"}, home.ListView1.Items.Cast(Of ListViewItem)().Select(Function(item) item.Text))
+                     Assert.Equal("Tools", GroupOf(home, "Cards"))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveApp_DeletesTheFocusedApp()
+        Seed({"Games"}, {"Solitaire", "/x/sol", "", 0}, {"Chess", "/x/chess", "", 0})
+        WithHome(Sub(home)
+                     home.ListView1.Items(0).Focused = True
+                     home.CmdRemoveApp.PerformClick()
+                     Assert.Equal({"Chess|/x/chess||0"}, Rows())
+                     Assert.Equal("Chess", home.ListView1.Items.Cast(Of ListViewItem)().Single().Text)
+                 End Sub)
+    End Sub
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function chmod(path As String, mode As Integer) As Integer
+    End Function
+
+    <Fact>
+    Public Sub LaunchApp_StartsTheFileOfTheDoubleClickedIcon()
+        Dim marker As String = IO.Path.Combine(Folder, "launched")
+        Dim script As String = IO.Path.Combine(Folder, "launch.sh")
+        IO.File.Delete(marker)
+        IO.File.WriteAllText(script, "#!/bin/sh" & vbLf & "touch '" & marker & "'" & vbLf)
+        chmod(script, &O755)
+        Seed({"Games"}, {"Launcher", script, "", 0})
+        WithHome(Sub(home)
+                     home.ListView1.Items(0).Focused = True
+                     GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(home.ListView1, {EventArgs.Empty})
+                 End Sub)
+        For attempt = 1 To 50
+            If IO.File.Exists(marker) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(IO.File.Exists(marker))
+    End Sub
+
+    ''' <summary>Opens the categories window from Home and runs the action in it.</summary>
+    Private Shared Sub InCategories(home As Home, action As Action(Of FrmNewCat))
+        Answer(Function(form) TypeOf form Is FrmNewCat, Sub(form) action(DirectCast(form, FrmNewCat)))
+        home.Cmd_NewCat.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub AddCategory_AppendsItEverywhere()
+        Seed({"Games", "Tools"})
+        WithHome(Sub(home)
+                     InCategories(home, Sub(dialog)
+                                            dialog.TxtNewCat.Text = "Media"
+                                            dialog.Cmd_NewCat.PerformClick()
+                                        End Sub)
+                     Assert.Equal("Games" & vbCrLf & "Tools" & vbCrLf & "Media", CategoriesFile())
+                     Assert.Equal({"Games", "Tools", "Media"}, home.List_Cat.Items.Cast(Of String)())
+                     Assert.Equal({"Games", "Tools", "Media"}, Headers(home))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RenameCategory_RenamesItEverywhere()
+        Seed({"Games", "Tools", "Office"})
+        WithHome(Sub(home)
+                     InCategories(home, Sub(dialog)
+                                            dialog.List_Cat.SelectedIndex = 1
+                                            AnswerInput("Edit category ...", "Utilities")
+                                            dialog.CmdModCat.PerformClick()
+                                        End Sub)
+                     Assert.Equal("Games" & vbCrLf & "Utilities" & vbCrLf & "Office", CategoriesFile())
+                     Assert.Equal({"Games", "Utilities", "Office"}, home.List_Cat.Items.Cast(Of String)())
+                     Assert.Equal({"Games", "Utilities", "Office"}, Headers(home))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RemoveCategory_DeletesItsAppsAndKeepsTheLaterAppsInTheirCategory()
+        Seed({"Games", "Tools", "Office"}, {"Solitaire", "/x/sol", "", 0}, {"Editor", "/x/ed", "", 1}, {"Calc", "/x/calc", "", 2})
+        WithHome(Sub(home)
+                     InCategories(home, Sub(dialog)
+                                            dialog.List_Cat.SelectedIndex = 1
+                                            dialog.CmdRemoveCat.PerformClick()
+                                        End Sub)
+                     Assert.Equal("Games" & vbCrLf & "Office", CategoriesFile())
+                     Assert.Equal({"Solitaire|/x/sol||0", "Calc|/x/calc||1"}, Rows())
+                     Assert.Equal({"Games", "Office"}, Headers(home))
+                     Assert.Equal("Office", GroupOf(home, "Calc"))
+                 End Sub)
+        ' After a restart too.
+        WithHome(Sub(home) Assert.Equal("Office", GroupOf(home, "Calc")))
+    End Sub
+
+    <Fact>
+    Public Sub About_OpensTheAboutWindow()
+        Seed({"Games"})
+        Dim shown As String = Nothing
+        WithHome(Sub(home)
+                     Answer(Function(form) TypeOf form Is FrmAbout,
+                            Sub(form)
+                                shown = DirectCast(form, FrmAbout).LblApp.Text
+                                form.Close()
+                            End Sub)
+                     home.AboutToolStripMenuItem.PerformClick()
+                 End Sub)
+        Assert.Equal("AppsBox 1.0", shown)
+    End Sub
+
+    <Fact>
+    Public Sub CheckLatestVersion_ShowsTheServedVersion()
+        Seed({"Games"})
+        ' The update server's stand-in serves this test's own file, reached as the HTTP proxy.
+        Dim served As String = IO.Path.Combine(Folder, "www", "appsbox", "checkforupdates.txt")
+        IO.File.WriteAllText(served, "AppsBox version: 2.5<br>")
+        Dim server As New Threading.Thread(AddressOf UpdateServer.Main) With {.IsBackground = True}
+        server.Start()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & UpdateServer.Port)
+        Dim shown As List(Of String) = Nothing
+        WithHome(Sub(home)
+                     Answer(Function(form) TypeOf form Is FrmAbout,
+                            Sub(form)
+                                shown = AnswerMessage()
+                                DirectCast(form, FrmAbout).CmdChkVer.PerformClick()
+                                form.Close()
+                            End Sub)
+                     home.AboutToolStripMenuItem.PerformClick()
+                 End Sub)
+        Assert.Equal({"Latest version: 2.5"}, shown)
+    End Sub
+
+End Class
