@@ -173,9 +173,10 @@ Public Class JobTests
     Public Sub CheckLatestVersion_ShowsTheServedVersion()
         Seed({"Games"})
         ' The update server's stand-in serves this test's own file, reached as the HTTP proxy.
-        Dim served As String = IO.Path.Combine(Folder, "www", "appsbox", "checkforupdates.txt")
-        IO.File.WriteAllText(served, "AppsBox version: 2.5<br>")
-        Dim server As New Threading.Thread(AddressOf UpdateServer.Main) With {.IsBackground = True}
+        Dim served As String = IO.Path.Combine(Folder, "served")
+        IO.Directory.CreateDirectory(IO.Path.Combine(served, "appsbox"))
+        IO.File.WriteAllText(IO.Path.Combine(served, "appsbox", "checkforupdates.txt"), "AppsBox version: 2.5<br>")
+        Dim server As New Threading.Thread(Sub() UpdateServer.Main({served})) With {.IsBackground = True}
         server.Start()
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & UpdateServer.Port)
         Dim shown As List(Of String) = Nothing
