@@ -110,6 +110,11 @@ Public Module Harness
         waiter.Start()
     End Sub
 
+    ''' <summary>Runs the action in the next window of the program's form T.</summary>
+    Public Sub AnswerDialog(Of T As Form)(action As Action(Of T))
+        Answer(Function(form) TypeOf form Is T, Sub(form) action(DirectCast(form, T)))
+    End Sub
+
     ''' <summary>
     ''' Answers the next message box with OK, and gives the list that then holds its message (read
     ''' from Mono's MessageBoxForm, which draws it itself).

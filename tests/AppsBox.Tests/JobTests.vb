@@ -9,16 +9,18 @@ Public Class JobTests
         Return home.ListView1.Items.Cast(Of ListViewItem)().Single(Function(item) item.Text = name).Group.Header
     End Function
 
-    Private Shared Function CategoriesFile() As String
-        Return IO.File.ReadAllText(IO.Path.Combine(Folder, "categories.infox"))
-    End Function
+    ''' <summary>The categories agree in categories.infox, in Home's list and in its groups.</summary>
+    Private Shared Sub AssertCategories(home As Home, ParamArray names() As String)
+        Assert.Equal(String.Join(vbCrLf, names), IO.File.ReadAllText(IO.Path.Combine(Folder, "categories.infox")))
+        Assert.Equal(names, home.List_Cat.Items.Cast(Of String)())
+        Assert.Equal(names, Headers(home))
+    End Sub
 
     <Fact>
     Public Sub Start_ShowsEachAppUnderItsCategory()
         Seed({"Games", "Tools"}, {"Solitaire", "/x/sol", "", 0}, {"Editor", "/x/ed", "", 1})
         WithHome(Sub(home)
-                     Assert.Equal({"Games", "Tools"}, Headers(home))
-                     Assert.Equal({"Games", "Tools"}, home.List_Cat.Items.Cast(Of String)())
+                     AssertCategories(home, "Games", "Tools")
                      Assert.Equal("Tools", GroupOf(home, "Editor"))
                      Assert.Equal(FormWindowState.Maximized, home.WindowState)
                  End Sub)
@@ -29,9 +31,8 @@ Public Class JobTests
         Seed({"Games", "Tools"})
         Dim image As String = IO.Path.Combine(Folder, "icons", "default.png")
         WithHome(Sub(home)
-                     Answer(Function(form) TypeOf form Is Form_NewApp,
-                            Sub(form)
-                                Dim dialog = DirectCast(form, Form_NewApp)
+                     AnswerDialog(Of Form_NewApp)(
+                            Sub(dialog)
                                 dialog.Txt_Name.Text = "Shell"
                                 dialog.Txt_PathFile.Text = "/bin/sh"
                                 dialog.Txt_PathImage.Text = image
@@ -51,9 +52,8 @@ Public Class JobTests
         Dim filled As String = Nothing
         WithHome(Sub(home)
                      home.ListView1.Items(0).Focused = True
-                     Answer(Function(form) TypeOf form Is Form_NewApp,
-                            Sub(form)
-                                Dim dialog = DirectCast(form, Form_NewApp)
+                     AnswerDialog(Of Form_NewApp)(
+                            Sub(dialog)
                                 filled = dialog.Txt_Name.Text & "|" & dialog.Txt_PathFile.Text & "|" & dialog.CmbCat.Text
                                 dialog.Txt_Name.Text = "Cards"
                                 dialog.Txt_PathImage.Text = "/nowhere/cards.png"
@@ -102,23 +102,17 @@ Public Class JobTests
         Assert.True(IO.File.Exists(marker))
     End Sub
 
-    ''' <summary>Opens the categories window from Home and runs the action in it.</summary>
-    Private Shared Sub InCategories(home As Home, action As Action(Of FrmNewCat))
-        Answer(Function(form) TypeOf form Is FrmNewCat, Sub(form) action(DirectCast(form, FrmNewCat)))
-        home.Cmd_NewCat.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub AddCategory_AppendsItEverywhere()
         Seed({"Games", "Tools"})
         WithHome(Sub(home)
-                     InCategories(home, Sub(dialog)
-                                            dialog.TxtNewCat.Text = "Media"
-                                            dialog.Cmd_NewCat.PerformClick()
-                                        End Sub)
-                     Assert.Equal("Games" & vbCrLf & "Tools" & vbCrLf & "Media", CategoriesFile())
-                     Assert.Equal({"Games", "Tools", "Media"}, home.List_Cat.Items.Cast(Of String)())
-                     Assert.Equal({"Games", "Tools", "Media"}, Headers(home))
+                     AnswerDialog(Of FrmNewCat)(
+                            Sub(dialog)
+                                dialog.TxtNewCat.Text = "Media"
+                                dialog.Cmd_NewCat.PerformClick()
+                            End Sub)
+                     home.Cmd_NewCat.PerformClick()
+                     AssertCategories(home, "Games", "Tools", "Media")
                  End Sub)
     End Sub
 
@@ -126,14 +120,14 @@ Public Class JobTests
     Public Sub RenameCategory_RenamesItEverywhere()
         Seed({"Games", "Tools", "Office"})
         WithHome(Sub(home)
-                     InCategories(home, Sub(dialog)
-                                            dialog.List_Cat.SelectedIndex = 1
-                                            AnswerInput("Edit category ...", "Utilities")
-                                            dialog.CmdModCat.PerformClick()
-                                        End Sub)
-                     Assert.Equal("Games" & vbCrLf & "Utilities" & vbCrLf & "Office", CategoriesFile())
-                     Assert.Equal({"Games", "Utilities", "Office"}, home.List_Cat.Items.Cast(Of String)())
-                     Assert.Equal({"Games", "Utilities", "Office"}, Headers(home))
+                     AnswerDialog(Of FrmNewCat)(
+                            Sub(dialog)
+                                dialog.List_Cat.SelectedIndex = 1
+                                AnswerInput("Edit category ...", "Utilities")
+                                dialog.CmdModCat.PerformClick()
+                            End Sub)
+                     home.Cmd_NewCat.PerformClick()
+                     AssertCategories(home, "Games", "Utilities", "Office")
                  End Sub)
     End Sub
 
@@ -141,13 +135,14 @@ Public Class JobTests
     Public Sub RemoveCategory_DeletesItsAppsAndKeepsTheLaterAppsInTheirCategory()
         Seed({"Games", "Tools", "Office"}, {"Solitaire", "/x/sol", "", 0}, {"Editor", "/x/ed", "", 1}, {"Calc", "/x/calc", "", 2})
         WithHome(Sub(home)
-                     InCategories(home, Sub(dialog)
-                                            dialog.List_Cat.SelectedIndex = 1
-                                            dialog.CmdRemoveCat.PerformClick()
-                                        End Sub)
-                     Assert.Equal("Games" & vbCrLf & "Office", CategoriesFile())
+                     AnswerDialog(Of FrmNewCat)(
+                            Sub(dialog)
+                                dialog.List_Cat.SelectedIndex = 1
+                                dialog.CmdRemoveCat.PerformClick()
+                            End Sub)
+                     home.Cmd_NewCat.PerformClick()
+                     AssertCategories(home, "Games", "Office")
                      Assert.Equal({"Solitaire|/x/sol||0", "Calc|/x/calc||1"}, Rows())
-                     Assert.Equal({"Games", "Office"}, Headers(home))
                      Assert.Equal("Office", GroupOf(home, "Calc"))
                  End Sub)
         ' After a restart too.
@@ -159,10 +154,10 @@ Public Class JobTests
         Seed({"Games"})
         Dim shown As String = Nothing
         WithHome(Sub(home)
-                     Answer(Function(form) TypeOf form Is FrmAbout,
-                            Sub(form)
-                                shown = DirectCast(form, FrmAbout).LblApp.Text
-                                form.Close()
+                     AnswerDialog(Of FrmAbout)(
+                            Sub(dialog)
+                                shown = dialog.LblApp.Text
+                                dialog.Close()
                             End Sub)
                      home.AboutToolStripMenuItem.PerformClick()
                  End Sub)
@@ -181,11 +176,11 @@ Public Class JobTests
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & UpdateServer.Port)
         Dim shown As List(Of String) = Nothing
         WithHome(Sub(home)
-                     Answer(Function(form) TypeOf form Is FrmAbout,
-                            Sub(form)
+                     AnswerDialog(Of FrmAbout)(
+                            Sub(dialog)
                                 shown = AnswerMessage()
-                                DirectCast(form, FrmAbout).CmdChkVer.PerformClick()
-                                form.Close()
+                                dialog.CmdChkVer.PerformClick()
+                                dialog.Close()
                             End Sub)
                      home.AboutToolStripMenuItem.PerformClick()
                  End Sub)

@@ -31,9 +31,8 @@ Public Class RuleTests
         Seed({"Games"})
         Dim shown As List(Of String) = Nothing
         WithHome(Sub(home)
-                     Answer(Function(form) TypeOf form Is Form_NewApp,
-                            Sub(form)
-                                Dim dialog = DirectCast(form, Form_NewApp)
+                     AnswerDialog(Of Form_NewApp)(
+                            Sub(dialog)
                                 dialog.Txt_Name.Text = "Shell"
                                 dialog.Txt_PathFile.Text = "/bin/sh"
                                 shown = AnswerMessage()
