@@ -1,7 +1,8 @@
 ' Stand-in for the web server behind the program's update URL: it listens on 127.0.0.1:8931 and
 ' answers a GET with the file that the request's path names under the folder given as its argument
-' (start.sh gives it www beside this file), or with 404. The program reaches it as its HTTP proxy (http_proxy), so the request line holds the
-' whole URL, as in "GET http://host/appsbox/checkforupdates.txt HTTP/1.1"; the path is taken from it.
+' (start.sh gives it www beside this file), or with 404. The program reaches it as its HTTP proxy
+' (http_proxy), so the request line holds the whole URL, as in
+' "GET http://host/appsbox/checkforupdates.txt HTTP/1.1"; the path is taken from it.
 Public Module UpdateServer
 
     Public Const Port As Integer = 8931
