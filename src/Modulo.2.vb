@@ -25,10 +25,8 @@ Partial Module Modulo
         ' A screen height of zero makes the quotient infinite or not-a-number. Neither matches any
         ' Case, so nothing is resized.
         Select Case Risoluzione
-            ' These labels are text. Visual Basic turns each into a number under the current
-            ' culture before comparing it with Risoluzione, so they match only where the decimal
-            ' separator is a comma.
-            Case Is = "1,60"
+            ' These labels are Single literals, like Risoluzione, so they match under any culture.
+            Case Is = 1.6F
                 ' Scaling runs unless both width and height equal the reference 1280x800. This
                 ' Case has no fixed block, so at 1280x800 Home keeps the size it already has.
                 If Not Larghezza = 1280 Or Not Altezza = 800 Then
@@ -67,7 +65,7 @@ Partial Module Modulo
                     Home.ListView1.Location = New System.Drawing.Point((12 * Altezza) / 800, Home.ListView1.Location.X)
                 End If
 
-            Case Is = "1,67"
+            Case Is = 1.67F
                 'Home
                 Home.Width = 1280
                 Home.Height = 728
@@ -91,7 +89,7 @@ Partial Module Modulo
                     'CmdModApp
                     Home.CmdModApp.Width = (59 * Larghezza) / 1280
                     Home.CmdModApp.Height = (43 * Altezza) / 768
-                    Home.CmdModApp.Location = New System.Drawing.Point((12 * Larghezza) / 1280, Home.CmdModApp.Location.Y)
+                    Home.CmdModApp.Location = New System.Drawing.Point((40 * Larghezza) / 1280, Home.CmdModApp.Location.Y)
                     Home.CmdModApp.Location = New System.Drawing.Point((172 * Altezza) / 768, Home.CmdModApp.Location.X)
                     'CmdRemoveApp
                     Home.CmdRemoveApp.Width = (59 * Larghezza) / 1280
@@ -101,11 +99,11 @@ Partial Module Modulo
                     'ListView1
                     Home.ListView1.Width = (1252 * Larghezza) / 1280
                     Home.ListView1.Height = (588 * Altezza) / 768
-                    Home.ListView1.Location = New System.Drawing.Point((71 * Larghezza) / 1280, Home.ListView1.Location.Y)
-                    Home.ListView1.Location = New System.Drawing.Point((162 * Altezza) / 768, Home.ListView1.Location.X)
+                    Home.ListView1.Location = New System.Drawing.Point((100 * Larghezza) / 1280, Home.ListView1.Location.Y)
+                    Home.ListView1.Location = New System.Drawing.Point((12 * Altezza) / 768, Home.ListView1.Location.X)
                 End If
 
-            Case Is = "1,71"
+            Case Is = 1.71F
                 'Home
                 Home.Width = 1024
                 Home.Height = 560
@@ -129,7 +127,7 @@ Partial Module Modulo
                     'CmdModApp
                     Home.CmdModApp.Width = (59 * Larghezza) / 1024
                     Home.CmdModApp.Height = (43 * Altezza) / 600
-                    Home.CmdModApp.Location = New System.Drawing.Point((12 * Larghezza) / 1024, Home.CmdModApp.Location.Y)
+                    Home.CmdModApp.Location = New System.Drawing.Point((40 * Larghezza) / 1024, Home.CmdModApp.Location.Y)
                     Home.CmdModApp.Location = New System.Drawing.Point((172 * Altezza) / 600, Home.CmdModApp.Location.X)
                     'CmdRemoveApp
                     Home.CmdRemoveApp.Width = (59 * Larghezza) / 1024
@@ -139,11 +137,11 @@ Partial Module Modulo
                     'ListView1
                     Home.ListView1.Width = (996 * Larghezza) / 1024
                     Home.ListView1.Height = (420 * Altezza) / 600
-                    Home.ListView1.Location = New System.Drawing.Point((71 * Larghezza) / 1024, Home.ListView1.Location.Y)
-                    Home.ListView1.Location = New System.Drawing.Point((162 * Altezza) / 600, Home.ListView1.Location.X)
+                    Home.ListView1.Location = New System.Drawing.Point((100 * Larghezza) / 1024, Home.ListView1.Location.Y)
+                    Home.ListView1.Location = New System.Drawing.Point((12 * Altezza) / 600, Home.ListView1.Location.X)
                 End If
 
-            Case Is = "1,33"
+            Case Is = 1.33F
                 'Home
                 Home.Width = 1024
                 Home.Height = 728
@@ -186,7 +184,7 @@ Partial Module Modulo
                     Home.ListView1.Location = New System.Drawing.Point((12 * Altezza) / 768, Home.ListView1.Location.X)
                 End If
 
-            Case Is = "1,25"
+            Case Is = 1.25F
                 'Home
                 Home.Width = 1280
                 Home.Height = 984
@@ -227,7 +225,7 @@ Partial Module Modulo
             ' 1360x768 and 1366x768 get separate branches because their ratios round to different
             ' values, 1.77 and 1.78. A scaled size keeps the proportion of its own reference
             ' width.
-            Case Is = "1,77"
+            Case Is = 1.77F
                 'Home
                 Home.Width = 1360
                 Home.Height = 728
@@ -256,7 +254,7 @@ Partial Module Modulo
                     'CmdRemoveApp
                     Home.CmdRemoveApp.Width = (59 * Larghezza) / 1360
                     Home.CmdRemoveApp.Height = (43 * Altezza) / 768
-                    Home.CmdRemoveApp.Location = New System.Drawing.Point((12 * Larghezza) / 1360, Home.CmdRemoveApp.Location.Y)
+                    Home.CmdRemoveApp.Location = New System.Drawing.Point((40 * Larghezza) / 1360, Home.CmdRemoveApp.Location.Y)
                     Home.CmdRemoveApp.Location = New System.Drawing.Point((237 * Altezza) / 768, Home.CmdRemoveApp.Location.X)
                     'ListView1
                     Home.ListView1.Width = (1170 * Larghezza) / 1360
@@ -265,7 +263,7 @@ Partial Module Modulo
                     Home.ListView1.Location = New System.Drawing.Point((12 * Altezza) / 768, Home.ListView1.Location.X)
                 End If
 
-            Case Is = "1,78"
+            Case Is = 1.78F
                 'Home
                 Home.Width = 1366
                 Home.Height = 728

@@ -28,12 +28,11 @@ Partial Module Modulo
         Scala = Math.Round(W / H, 2)
 
 
-        ' The case labels are text written with a comma as the decimal mark. They are compared
-        ' with the Single Scala after conversion from text, which uses the current culture's
-        ' number format. There is no Case Else, so a ratio such as 2560/1080 = 2.37 leaves every
-        ' control at its designer size.
+        ' The case labels are Single literals, like Scala, so they match under any culture. There
+        ' is no Case Else, so a ratio such as 2560/1080 = 2.37 leaves every control at its designer
+        ' size.
         Select Case Scala
-            Case "1,60"
+            Case 1.6F
                 ' At the reference resolution both factors are 1, so the designer sizes already
                 ' apply and the method returns without touching any control.
                 If W = 1280 And H = 800 Then
@@ -98,7 +97,7 @@ Partial Module Modulo
                 End If
             ' Reference 1280 by 768. Because 800/480 also rounds to 1.67, an 800 by 480 screen
             ' lands here and is scaled by 0.625 on both axes.
-            Case "1,67"
+            Case 1.67F
                 If W = 1280 And H = 768 Then
                     Exit Sub
                 Else
@@ -153,7 +152,7 @@ Partial Module Modulo
                 End If
             ' Reference 1024 by 600, whose ratio of 1.7067 rounds to 1.71. A 1280 by 750 screen
             ' would also land here and get a factor of 1.25 on both axes.
-            Case "1,71"
+            Case 1.71F
                 If W = 1024 And H = 600 Then
                     Exit Sub
                 Else
@@ -208,7 +207,7 @@ Partial Module Modulo
             ' Reference 1024 by 768. The resolutions 800 by 600, 1280 by 960 and 1600 by 1200 also
             ' round to 1.33. They are scaled by 0.78125, 1.25 and 1.5625 respectively, the same
             ' factor on both axes.
-            Case "1,33"
+            Case 1.33F
                 If W = 1024 And H = 768 Then
                     Exit Sub
                 Else
@@ -262,7 +261,7 @@ Partial Module Modulo
                 End If
             ' Reference 1280 by 1024, an exact ratio of 1.25. Any other 5:4 screen gets equal
             ' width and height factors, for example 1.25 at 1600 by 1280.
-            Case "1,25"
+            Case 1.25F
                 If W = 1280 And H = 1024 Then
                     Exit Sub
                 Else
@@ -317,7 +316,7 @@ Partial Module Modulo
 
             ' Reference 1360 by 768. Its ratio of 1.7708 rounds to 1.77, which keeps it apart from
             ' 1366 by 768 in the next branch even though both are close to 16:9.
-            Case "1,77"
+            Case 1.77F
                 If W = 1360 And H = 768 Then
                     Exit Sub
                 Else
@@ -375,7 +374,7 @@ Partial Module Modulo
             ' by 1080, since each rounds to 1.78. At 1920 by 1080 the width factor is 1920/1366 ≈
             ' 1.406 and the height factor is 1080/768 ≈ 1.406. The form then becomes about 512 by
             ' 610, and each button about 83 by 60.
-            Case "1,78"
+            Case 1.78F
                 If W = 1366 And H = 768 Then
                     Exit Sub
                 Else

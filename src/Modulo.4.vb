@@ -47,8 +47,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 800
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 800, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 800, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1280, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 800, Form_NewApp.Label1.Location.X)
 
 
                     ' Font sizes are never changed here. Text keeps its size while the text boxes,
@@ -125,8 +125,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 768
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 768, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 768, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1280, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 768, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1280
@@ -191,8 +191,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 600
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1024, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 600, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1024, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 600, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1024, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 600, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1024
@@ -258,8 +258,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 768
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1024, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 768, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1024, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 768, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1024, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 768, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1024
@@ -323,8 +323,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 1024
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 1024, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1280, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 1024, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1280, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 1024, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1280
@@ -389,8 +389,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 768
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1360, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 768, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1360, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 768, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1360, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 768, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1360
@@ -459,8 +459,8 @@ Partial Module Modulo
                     Form_NewApp.GroupBox1.Height = 250 * Height / 768
                     Form_NewApp.GroupBox1.Location = New Point(12 * Width / 1366, Form_NewApp.GroupBox1.Location.Y)
                     Form_NewApp.GroupBox1.Location = New Point(12 * Height / 768, Form_NewApp.GroupBox1.Location.X)
-                    Form_NewApp.GroupBox1.Location = New Point(16 * Width / 1366, Form_NewApp.GroupBox1.Location.Y)
-                    Form_NewApp.GroupBox1.Location = New Point(6 * Height / 768, Form_NewApp.GroupBox1.Location.X)
+                    Form_NewApp.Label1.Location = New Point(16 * Width / 1366, Form_NewApp.Label1.Location.Y)
+                    Form_NewApp.Label1.Location = New Point(6 * Height / 768, Form_NewApp.Label1.Location.X)
 
 
                     Form_NewApp.Txt_Name.Width = 208 * Width / 1366

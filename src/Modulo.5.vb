@@ -23,7 +23,7 @@ Partial Module Modulo
         ' reference resolution differs. A control added or resized on the form must be updated in
         ' all seven branches.
         Select Case RapportoLarghezza_Altezza
-            Case "1,60"
+            Case 1.6F
                 ' The reference resolution itself needs no scaling. Every formula below would
                 ' return its design number unchanged there, so the whole block is skipped. Any
                 ' other 16:10 screen, such as 1440x900 or 1680x1050, is scaled from 1280x800.
@@ -69,7 +69,7 @@ Partial Module Modulo
 
             ' 1280/768 = 1.6667 rounds to 1.67, so 1280x768 is both the reference and the only
             ' common size landing here.
-            Case "1,67"
+            Case 1.67F
                 If (Resolution_X <> 1280) Or (Resolution_Y <> 768) Then
                     FrmAbout.Width = ((534 * Resolution_X) / 1280)
                     FrmAbout.Height = ((206 * Resolution_Y) / 768)
@@ -101,7 +101,7 @@ Partial Module Modulo
                 End If
 
             ' 1024/600 = 1.7067 rounds to 1.71.
-            Case "1,71"
+            Case 1.71F
                 If (Resolution_X <> 1024) Or (Resolution_Y <> 600) Then
                     FrmAbout.Width = ((534 * Resolution_X) / 1024)
                     FrmAbout.Height = ((206 * Resolution_Y) / 600)
@@ -134,7 +134,7 @@ Partial Module Modulo
 
             ' The 4:3 sizes land here, for example 800x600, 1024x768, 1280x960 and 1600x1200, all
             ' scaled from 1024x768.
-            Case "1,33"
+            Case 1.33F
                 ' For example, at 1600x1200 the form width becomes 534 * 1600 / 1024 = 834.375,
                 ' giving 834.
                 If (Resolution_X <> 1024) Or (Resolution_Y <> 768) Then
@@ -168,7 +168,7 @@ Partial Module Modulo
                 End If
 
             ' 1280/1024 = 1.25 exactly, so only 5:4 screens reach this branch.
-            Case "1,25"
+            Case 1.25F
                 If (Resolution_X <> 1280) Or (Resolution_Y <> 1024) Then
                     FrmAbout.Width = ((534 * Resolution_X) / 1280)
                     FrmAbout.Height = ((206 * Resolution_Y) / 1024)
@@ -201,7 +201,7 @@ Partial Module Modulo
 
             ' 1360/768 = 1.7708 rounds to 1.77. Another screen reaches this branch only if its
             ' ratio also rounds to 1.77.
-            Case "1,77"
+            Case 1.77F
                 If (Resolution_X <> 1360) Or (Resolution_Y <> 768) Then
                     FrmAbout.Width = ((534 * Resolution_X) / 1360)
                     FrmAbout.Height = ((206 * Resolution_Y) / 768)
@@ -235,7 +235,7 @@ Partial Module Modulo
             ' 1366/768 = 1.7786 and 1920/1080 = 1.7778 both round to 1.78. As a result, full 16:9
             ' screens such as 1600x900, 1920x1080 and 2560x1440 are scaled from 1366x768, not from
             ' 1360x768.
-            Case "1,78"
+            Case 1.78F
                 If (Resolution_X <> 1366) Or (Resolution_Y <> 768) Then
                     ' For example, at 1920x1080 the width is 534 * 1920 / 1366 = 750.57, giving
                     ' 751, and the height is 206 * 1080 / 768 = 289.69, giving 290.

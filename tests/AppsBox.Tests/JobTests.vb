@@ -23,6 +23,8 @@ Public Class JobTests
                      AssertCategories(home, "Games", "Tools")
                      Assert.Equal("Tools", GroupOf(home, "Editor"))
                      Assert.Equal(FormWindowState.Maximized, home.WindowState)
+                     ' Scaled to the 1440x900 screen from 1280x800: (12, 100) * 1.125.
+                     Assert.Equal(New Point(14, 112), home.ListView1.Location)
                  End Sub)
     End Sub
 
@@ -30,9 +32,11 @@ Public Class JobTests
     Public Sub AddApp_StoresItUnderTheChosenCategory()
         Seed({"Games", "Tools"})
         Dim image As String = IO.Path.Combine(Folder, "icons", "default.png")
+        Dim box As Point
         WithHome(Sub(home)
                      AnswerDialog(Of Form_NewApp)(
                             Sub(dialog)
+                                box = dialog.GroupBox1.Location
                                 dialog.Txt_Name.Text = "Shell"
                                 dialog.Txt_PathFile.Text = "/bin/sh"
                                 dialog.Txt_PathImage.Text = image
@@ -44,6 +48,7 @@ Public Class JobTests
                      Assert.Equal({"Shell|/bin/sh|" & image & "|1"}, Rows())
                      Assert.Equal("Tools", GroupOf(home, "Shell"))
                  End Sub)
+        Assert.Equal(New Point(14, 14), box)
     End Sub
 
     <Fact>
