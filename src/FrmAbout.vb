@@ -41,7 +41,13 @@ Public Class FrmAbout
         Dim Testo As String = ""
         Dim Pos As Integer = 0
         ' Expects the version between the first ':' and the next '<'.
-        Testo = RiceviPagina("http://sunboxsoftware.example/appsbox/checkforupdates.txt")
+        ' Offline, on a time-out or on an HTTP error the request fails, and the reason is shown.
+        Try
+            Testo = RiceviPagina("http://sunboxsoftware.example/appsbox/checkforupdates.txt")
+        Catch ex As WebException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
 
         ' With no ':', Pos is 0 and nothing is removed.
         Pos = Testo.IndexOf(":") + 1

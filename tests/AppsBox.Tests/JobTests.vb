@@ -178,17 +178,23 @@ Public Class JobTests
         IO.File.WriteAllText(IO.Path.Combine(served, "appsbox", "checkforupdates.txt"), "AppsBox version: 2.5<br>")
         Dim server As New Threading.Thread(Sub() UpdateServer.Main({served})) With {.IsBackground = True}
         server.Start()
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & UpdateServer.Port)
+        Dim offline As List(Of String) = Nothing
         Dim shown As List(Of String) = Nothing
         WithHome(Sub(home)
                      AnswerDialog(Of FrmAbout)(
                             Sub(dialog)
+                                ' Through a proxy port where nothing listens, the failure is shown.
+                                Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+                                offline = AnswerMessage()
+                                dialog.CmdChkVer.PerformClick()
+                                Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & UpdateServer.Port)
                                 shown = AnswerMessage()
                                 dialog.CmdChkVer.PerformClick()
                                 dialog.Close()
                             End Sub)
                      home.AboutToolStripMenuItem.PerformClick()
                  End Sub)
+        Assert.Single(offline)
         Assert.Equal({"Latest version: 2.5"}, shown)
     End Sub
 
