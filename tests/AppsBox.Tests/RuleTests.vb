@@ -27,7 +27,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub AddApp_WithAnEmptyFieldStoresNothing()
+    Public Sub AddApp_WithAnEmptyFieldOrAnInvalidImageStoresNothing()
         Seed({"Games"})
         Dim shown As List(Of String) = Nothing
         WithHome(Sub(home)
@@ -37,12 +37,16 @@ Public Class RuleTests
                                 dialog.Txt_PathFile.Text = "/bin/sh"
                                 shown = AnswerMessage()
                                 dialog.Cmd_Add.PerformClick()
+                                dialog.Txt_PathImage.Text = "/nowhere/shell.png"
+                                Dim invalid = AnswerMessage()
+                                dialog.Cmd_Add.PerformClick()
+                                shown.AddRange(invalid)
                                 dialog.Close()
                             End Sub)
                      home.CmdNewApp.PerformClick()
                      Assert.Empty(home.ListView1.Items)
                  End Sub)
-        Assert.Equal({"Fill all fields"}, shown)
+        Assert.Equal({"Fill all fields", "Invalid image!"}, shown)
         Assert.Empty(Rows())
     End Sub
 
