@@ -96,8 +96,11 @@ Public Class Form_NewApp
                 Cmd.Parameters.AddWithValue("?", CmbCat.SelectedIndex.ToString)
                 Cmd.Parameters.AddWithValue("?", Txt_PathImage.Text)
             End If
-            Cmd.ExecuteNonQuery()
-            Con.Close()
+            Try
+                Cmd.ExecuteNonQuery()
+            Finally
+                Con.Close()
+            End Try
             REFRESHLIST()
             If modapp = True Then
                 Dim lvd2 As ListViewItem
@@ -105,6 +108,7 @@ Public Class Form_NewApp
                 Dim Category As Integer
                 Dim Path_image As String
                 Home.ListView1.Items.Clear()
+                Home.ImageList1.Images.Clear()
                 For index = 0 To Home.Table_Home.RowCount - 1
                     Name = Home.Table_Home.Item(1, index).Value.ToString
                     Category = CInt(Home.Table_Home.Item(4, index).Value)

@@ -153,13 +153,16 @@ Public Class FrmNewCat
         ' The Category column holds the category's position in the list, so rows are deleted by
         ' the index the item had before removal.
         sql = "DELETE FROM DB_Apps WHERE Category = " & tmpPos & ";"
-        mycommand = New OleDb.OleDbCommand(sql, myconnection)
-        mycommand.ExecuteNonQuery()
-        ' The apps of the later categories move down one position, as their categories did.
-        mycommand = New OleDb.OleDbCommand("UPDATE DB_Apps SET Category = Category - 1 WHERE Category > ?;", myconnection)
-        mycommand.Parameters.AddWithValue("?", tmpPos)
-        mycommand.ExecuteNonQuery()
-        myconnection.Close()
+        Try
+            mycommand = New OleDb.OleDbCommand(sql, myconnection)
+            mycommand.ExecuteNonQuery()
+            ' The apps of the later categories move down one position, as their categories did.
+            mycommand = New OleDb.OleDbCommand("UPDATE DB_Apps SET Category = Category - 1 WHERE Category > ?;", myconnection)
+            mycommand.Parameters.AddWithValue("?", tmpPos)
+            mycommand.ExecuteNonQuery()
+        Finally
+            myconnection.Close()
+        End Try
 
         '5 - ricarico tabella
         REFRESHLIST()

@@ -111,9 +111,11 @@ Public Class Home
             ' OLE DB binds parameters by position, so the "?" name is not used to match.
             cmdInsert.Parameters.AddWithValue("?", Table_Home.Item(0, ListView1.FocusedItem.Index).Value)
 
-            cmdInsert.ExecuteNonQuery()
-
-            cnString.Close()
+            Try
+                cmdInsert.ExecuteNonQuery()
+            Finally
+                cnString.Close()
+            End Try
 
             REFRESHLIST()
 
