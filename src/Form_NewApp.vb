@@ -52,16 +52,16 @@ Public Class Form_NewApp
 
     Private Sub Cmd_Add_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles Cmd_Add.Click
         If Txt_Name.Text <> "" And Txt_PathFile.Text <> "" And Txt_PathImage.Text <> "" Then
+            ' A file that is not an image, or a new app's image path that is not there, is refused
+            ' before anything is stored; an edited app whose image is not there gets default.png.
+            Dim item1 As System.Drawing.Image = Nothing
+            Try
+                If modapp = False Or File.Exists(Txt_PathImage.Text) Then item1 = System.Drawing.Image.FromFile(Txt_PathImage.Text)
+            Catch ex As Exception
+                MsgBox("Invalid image!", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End Try
             If modapp = False Then
-                Dim item1 As System.Drawing.Image
-                ' An image path that is not there or not an image is refused before anything is
-                ' stored.
-                Try
-                    item1 = System.Drawing.Image.FromFile(Txt_PathImage.Text)
-                Catch ex As Exception
-                    MsgBox("Invalid image!", MsgBoxStyle.Exclamation)
-                    Exit Sub
-                End Try
                 Home.ImageList1.Images.Add(item1)
                 ' The new image was appended last, so Count - 1 is its index; the group is picked
                 ' by the combo position.

@@ -50,6 +50,25 @@ Public Class RuleTests
         Assert.Empty(Rows())
     End Sub
 
+    <Fact>
+    Public Sub EditApp_RefusesAFileThatIsNotAnImage()
+        Seed({"Games"}, {"Solitaire", "/x/sol", "", 0})
+        Dim shown As List(Of String) = Nothing
+        WithHome(Sub(home)
+                     home.ListView1.Items(0).Focused = True
+                     AnswerDialog(Of Form_NewApp)(
+                            Sub(dialog)
+                                dialog.Txt_PathImage.Text = IO.Path.Combine(Folder, "categories.infox")
+                                shown = AnswerMessage()
+                                dialog.Cmd_Add.PerformClick()
+                                dialog.Close()
+                            End Sub)
+                     home.CmdModApp.PerformClick()
+                 End Sub)
+        Assert.Equal({"Invalid image!"}, shown)
+        Assert.Equal({"Solitaire|/x/sol||0"}, Rows())
+    End Sub
+
     ''' <summary>The colour at the middle of an app's icon.</summary>
     Private Shared Function IconColour(home As Home, name As String) As Color
         Dim item = home.ListView1.Items.Cast(Of ListViewItem)().Single(Function(candidate) candidate.Text = name)
