@@ -155,7 +155,7 @@ Public Class Home
 
     Private Sub CmdModApp_Click(sender As Object, e As EventArgs) Handles CmdModApp.Click
 
-        If Table_Home.RowCount > 0 Then
+        If Table_Home.RowCount > 0 AndAlso ListView1.FocusedItem IsNot Nothing Then
             modapp = True
             Form_NewApp.ShowDialog()
 

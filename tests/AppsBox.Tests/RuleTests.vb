@@ -15,14 +15,16 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub RemoveApp_RefusesWithNoIconFocused()
+    Public Sub EditAndRemoveApp_RefuseWithNoIconFocused()
         Seed({"Games"}, {"Solitaire", "/x/sol", "", 0})
-        Dim shown As List(Of String) = Nothing
+        Dim shown As New List(Of List(Of String))
         WithHome(Sub(home)
-                     shown = AnswerMessage()
-                     home.CmdRemoveApp.PerformClick()
+                     For Each button In {home.CmdModApp, home.CmdRemoveApp}
+                         shown.Add(AnswerMessage())
+                         button.PerformClick()
+                     Next
                  End Sub)
-        Assert.Equal({"No app selected!"}, shown)
+        Assert.Equal({"No app selected!", "No app selected!"}, shown.SelectMany(Function(messages) messages))
         Assert.Equal({"Solitaire|/x/sol||0"}, Rows())
     End Sub
 
