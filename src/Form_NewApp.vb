@@ -54,15 +54,15 @@ Public Class Form_NewApp
         If Txt_Name.Text <> "" And Txt_PathFile.Text <> "" And Txt_PathImage.Text <> "" Then
             ' A file that is not an image, or a new app's image path that is not there, is refused
             ' before anything is stored; an edited app whose image is not there gets default.png.
-            Dim item1 As System.Drawing.Image = Nothing
+            Dim img1 As System.Drawing.Image = Nothing
             Try
-                If modapp = False Or File.Exists(Txt_PathImage.Text) Then item1 = System.Drawing.Image.FromFile(Txt_PathImage.Text)
+                If modapp = False Or File.Exists(Txt_PathImage.Text) Then img1 = System.Drawing.Image.FromFile(Txt_PathImage.Text)
             Catch ex As Exception
                 MsgBox("Invalid image!", MsgBoxStyle.Exclamation)
                 Exit Sub
             End Try
             If modapp = False Then
-                Home.ImageList1.Images.Add(item1)
+                Home.ImageList1.Images.Add(img1)
                 ' The new image was appended last, so Count - 1 is its index; the group is picked
                 ' by the combo position.
                 Dim Lvi As New ListViewItem(Txt_Name.Text, Home.ImageList1.Images.Count - 1, Home.ListView1.Groups(CmbCat.SelectedIndex))
@@ -103,7 +103,7 @@ Public Class Form_NewApp
             End Try
             REFRESHLIST()
             If modapp = True Then
-                Dim lvd2 As ListViewItem
+                Dim Lvi As ListViewItem
                 Dim Name As String
                 Dim Category As Integer
                 Dim Path_image As String
@@ -124,8 +124,8 @@ Public Class Form_NewApp
                     End If
 
                     ' Each image is added just before its item, so Count - 1 pairs them.
-                    lvd2 = New ListViewItem(Name, Home.ImageList1.Images.Count - 1, Home.ListView1.Groups(Category))
-                    Home.ListView1.Items.Add(lvd2)
+                    Lvi = New ListViewItem(Name, Home.ImageList1.Images.Count - 1, Home.ListView1.Groups(Category))
+                    Home.ListView1.Items.Add(Lvi)
                 Next
             End If
             Me.Close()

@@ -74,11 +74,11 @@ Public Class FrmAbout
 
     End Sub
 
-    Private Sub LinkSite_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSite.LinkClicked
+    Private Sub LinkSite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSite.LinkClicked
         Process.Start("http://sunboxsoftware.example/software.html")
     End Sub
 
-    Private Sub LinkRbugs_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkRbugs.LinkClicked
+    Private Sub LinkRbugs_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkRbugs.LinkClicked
         Process.Start("http://sunboxsoftware.example/contacts.html")
     End Sub
 End Class

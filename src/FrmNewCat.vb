@@ -10,12 +10,12 @@ Public Class FrmNewCat
         ' Append to both lists and the groups so their indices stay aligned.
         Home.List_Cat.Items.Add(myNewName)
         'è lo standard che viene usato per la tecnica... v1.5
-        Dim Stringa As New ListViewGroup(myNewName)
-        Home.ListView1.Groups.Add(Stringa)
+        Dim groupo As New ListViewGroup(myNewName)
+        Home.ListView1.Groups.Add(groupo)
 
-        Dim myStrap As String = Application.StartupPath + "\categories.infox"
+        Dim myPath As String = Application.StartupPath + "\categories.infox"
         Dim mySwriter As StreamWriter
-        mySwriter = New StreamWriter(myStrap, False)
+        mySwriter = New StreamWriter(myPath, False)
         For i = 0 To List_Cat.Items.Count - 1
             ' One name per line, with no line break after the last one.
             If (i) < List_Cat.Items.Count - 1 Then
@@ -69,9 +69,9 @@ Public Class FrmNewCat
             Home.ListView1.Groups(tmpPos).Name = myNewName
             Home.ListView1.Groups(tmpPos).Header = myNewName
 
-            Dim myStrap As String = Application.StartupPath + "\categories.infox"
+            Dim myPath As String = Application.StartupPath + "\categories.infox"
             Dim mySwriter As StreamWriter
-            mySwriter = New StreamWriter(myStrap, False)
+            mySwriter = New StreamWriter(myPath, False)
             For tmpPos = 0 To List_Cat.Items.Count - 1
                 If (tmpPos) < List_Cat.Items.Count - 1 Then
                     mySwriter.Write(List_Cat.Items(tmpPos).ToString() + vbCrLf)
@@ -133,9 +133,9 @@ Public Class FrmNewCat
         ' removed there.
         Home.List_Cat.Items.RemoveAt(tmpPos)
         '2 - pushing del file delle categorie esterno
-        Dim myStrap As String = Application.StartupPath + "\categories.infox"
+        Dim myPath As String = Application.StartupPath + "\categories.infox"
         Dim mySwriter As StreamWriter
-        mySwriter = New StreamWriter(myStrap, False)
+        mySwriter = New StreamWriter(myPath, False)
         For i = 0 To List_Cat.Items.Count - 1
             If (i) < List_Cat.Items.Count - 1 Then
                 mySwriter.Write(List_Cat.Items(i).ToString() + vbCrLf)

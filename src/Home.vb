@@ -34,7 +34,7 @@ Public Class Home
     End Sub
 
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.Visible = False
 
@@ -100,21 +100,21 @@ Public Class Home
 
             Dim dbConnectionString As String
             dbConnectionString = "Provider=Microsoft.JET.OLEDB.4.0;Data Source=" & Application.StartupPath & "\data\data.mdb"
-            Dim cnString As New OleDbConnection(dbConnectionString)
-            cnString.Open()
+            Dim dbConnection As New OleDbConnection(dbConnectionString)
+            dbConnection.Open()
             Dim strSQL As String
 
             ' DELETE
 
             strSQL = "DELETE FROM DB_Apps WHERE ID = ?;"
-            Dim cmdInsert As New OleDbCommand(strSQL, cnString)
+            Dim cmdDelete As New OleDbCommand(strSQL, dbConnection)
             ' OLE DB binds parameters by position, so the "?" name is not used to match.
-            cmdInsert.Parameters.AddWithValue("?", Table_Home.Item(0, ListView1.FocusedItem.Index).Value)
+            cmdDelete.Parameters.AddWithValue("?", Table_Home.Item(0, ListView1.FocusedItem.Index).Value)
 
             Try
-                cmdInsert.ExecuteNonQuery()
+                cmdDelete.ExecuteNonQuery()
             Finally
-                cnString.Close()
+                dbConnection.Close()
             End Try
 
             REFRESHLIST()
@@ -132,7 +132,7 @@ Public Class Home
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         List_Cat.Font = New Font("Tahoma", List_Cat.Font.Size() + 1, FontStyle.Bold)
         ListView1.Font = New Font("Tahoma", ListView1.Font.Size() + 1)

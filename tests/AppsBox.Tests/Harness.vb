@@ -44,7 +44,7 @@ Public Module Harness
         Return result.ToArray()
     End Function
 
-    ' The main form of the running test. Under Mono, Form1_Load's "Me.Visible = True" goes on
+    ' The main form of the running test. Under Mono, Home_Load's "Me.Visible = True" goes on
     ' running the messages of the form's thread and does not return while the form is there, so all
     ' tests share one thread for the forms, each Home opened from inside the last, and the tests
     ' reach it through Invoke on its ListView (the form's own handle is never finished, so an

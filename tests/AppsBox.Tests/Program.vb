@@ -1,5 +1,5 @@
-' Runs the tests, then ends the process at once: the forms' thread is still inside the last Home's
-' Form1_Load (see Harness), and Mono fails when it aborts that thread at a normal exit.
+' Runs the tests, then ends the process at once: the forms' thread is still inside Home_Load of the last
+' Home (see Harness), and Mono fails when it aborts that thread at a normal exit.
 Module Program
 
     <Runtime.InteropServices.DllImport("libc")>
