@@ -16,14 +16,12 @@ Public Class FrmAbout
         Dim HTTP_RESPONSE As WebResponse = Nothing
         Dim HTTP_STREAM As Stream = Nothing
         Dim HTTP_CONTENT As String = ""
-        Dim HTTP_HEADER As String = ""
 
         HTTP_REQUEST = CType(WebRequest.Create(INDIRIZZO), HttpWebRequest)
         ' Timeout is in milliseconds. GetResponse throws WebException on timeout or HTTP error.
         HTTP_REQUEST.Timeout = 30000
         HTTP_REQUEST.UserAgent = "UserAgent"
         HTTP_RESPONSE = HTTP_REQUEST.GetResponse()
-        HTTP_HEADER = HTTP_RESPONSE.Headers.ToString
         HTTP_STREAM = HTTP_RESPONSE.GetResponseStream()
         ' Always decoded as UTF-8, ignoring any charset in the response headers.
         Dim HTTP_READER As StreamReader = New StreamReader(HTTP_STREAM, System.Text.Encoding.UTF8)

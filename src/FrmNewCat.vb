@@ -4,7 +4,6 @@ Public Class FrmNewCat
     Private Sub Cmd_NewCat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cmd_NewCat.Click
 
         Dim myNewName As String
-        myNewName = ""
         myNewName = TxtNewCat.Text
         List_Cat.Items.Add(myNewName)
         ' Append to both lists and the groups so their indices stay aligned.
@@ -37,12 +36,9 @@ Public Class FrmNewCat
         Dim tmp(256) As String
         Dim a As Integer
         Dim myNewName As String
-        myNewName = ""
         myNewName = InputBox("New name category:", "Edit category ...")
         ' An empty answer, which Cancel also returns, changes nothing, but the form still closes.
         If (myNewName <> "") AndAlso List_Cat.SelectedIndex >= 0 Then
-            a = 0
-
             For a = 0 To (List_Cat.SelectedIndex) - 1 'questo si ferma prima dell'elemento da modificare
                 tmp(a) = List_Cat.Items(a).ToString
             Next
