@@ -40,7 +40,8 @@ Partial Module Modulo
                     'Cmd_NewCat
                     Home.Cmd_NewCat.Width = (59 * Larghezza) / 1280
                     Home.Cmd_NewCat.Height = (43 * Altezza) / 800
-                    ' X is scaled by the width ratio while Y is carried over unchanged.
+                    ' The first line holds the scaled Y (40) in X; the second moves it into Y and
+                    ' sets X (12), so the button ends at its designer place (12, 40), scaled.
                     Home.Cmd_NewCat.Location = New System.Drawing.Point((40 * Larghezza) / 1280, Home.Cmd_NewCat.Location.Y)
                     Home.Cmd_NewCat.Location = New System.Drawing.Point((12 * Altezza) / 800, Home.Cmd_NewCat.Location.X)
                     'CmdNewApp
